@@ -1,0 +1,4 @@
+Friend Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+End Class
