@@ -57,8 +57,8 @@ Partial Friend Class FrmMain
 
     Private Sub SubLensInfoInit()
         Lblccd.Text = "/CCD尺寸        :"
-        Lblfmax.Text = "/最小焦距[mm]:"
-        Lblfmin.Text = "/最大焦距[mm]:"
+        Lblfmax.Text = "/最大焦距[mm]:"
+        Lblfmin.Text = "/最小焦距[mm]:"
         LblPic_a.Text = "/有效像素 a      :"
         LblPic_b.Text = "/有效像素 b      :"
         LblPic_ab.Text = "/（a*b）/1百万 :"
@@ -141,8 +141,8 @@ Partial Friend Class FrmMain
                         Txt_ang_f.Text = str_P_fMin
                         Txt_L_f.Text = str_P_fMin
 
-                        Lblfmax.Text = "/最小焦距[mm]:" & Trim(str_P_fMax)
-                        Lblfmin.Text = "/最大焦距[mm]:" & Trim(str_P_fMin)
+                        Lblfmax.Text = "/最大焦距[mm]:" & Trim(str_P_fMax)
+                        Lblfmin.Text = "/最小焦距[mm]:" & Trim(str_P_fMin)
                     End If
 
                     ' Only the first camera whose code matches is used. Later entries with the
@@ -153,8 +153,8 @@ Partial Friend Class FrmMain
                 Call Sub_lbl_ON()
                 Call Sub_lbl_OFF(ST_cameraData(i).intCCD)
                 Lblccd.Text = "/CCD尺寸        :" & "1/" & Trim(Str(ST_cameraData(i).intCCD))
-                Lblfmax.Text = "/最小焦距[mm]:" & Trim(ST_cameraData(i).strF_max)
-                Lblfmin.Text = "/最大焦距[mm]:" & Trim(ST_cameraData(i).strF_min)
+                Lblfmax.Text = "/最大焦距[mm]:" & Trim(ST_cameraData(i).strF_max)
+                Lblfmin.Text = "/最小焦距[mm]:" & Trim(ST_cameraData(i).strF_min)
                 LblPic_a.Text = "/有效像素 a      :" & Trim(Str(ST_cameraData(i).intPixles_a))
                 LblPic_b.Text = "/有效像素 b      :" & Trim(Str(ST_cameraData(i).intPixles_b))
                 LblPic_ab.Text = "/（a*b）/1百万 :" & Trim(ST_cameraData(i).strPixles_ab)
@@ -276,8 +276,8 @@ Partial Friend Class FrmMain
             ' Only the first lens whose code matches is used. Its focal range and CCD replace any
             ' values taken from the camera.
             If strLens_Dim = ST_lensData(i).strLensCode Then
-                Lblfmax.Text = "/最小焦距[mm]:" & Trim(ST_lensData(i).strF_max)
-                Lblfmin.Text = "/最大焦距[mm]:" & Trim(ST_lensData(i).strF_min)
+                Lblfmax.Text = "/最大焦距[mm]:" & Trim(ST_lensData(i).strF_max)
+                Lblfmin.Text = "/最小焦距[mm]:" & Trim(ST_lensData(i).strF_min)
                 str_P_fMin = ST_lensData(i).strF_min
                 str_P_fMax = ST_lensData(i).strF_max
                 str_P_CCD = ST_lensData(i).intCCD
