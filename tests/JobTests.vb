@@ -8,7 +8,7 @@ Public Class JobTests
         Using form As FrmMain = ShowMain()
             Assert.Equal("LensCalculater", form.Text)
             Assert.Equal(New System.Drawing.Size(521, 272), form.Image1.Image.Size)
-            Assert.NotNull(form.Icon)
+            Assert.Equal(16, form.Icon.Width)
             Assert.Equal("WV-CL930", ST_cameraData(35).strCameraCode)
             Assert.Equal("WV-LZ80/2", ST_lensData(10).strLensCode)
             Assert.False(form.FraCameraSlect.Enabled)

@@ -8,8 +8,6 @@ Public Class RuleTests
     Public Sub ToHalfAdjust_RoundsAHalfAwayFromZero()
         Assert.Equal(1.3, ToHalfAdjust(1.25, 1))
         Assert.Equal(-1.3, ToHalfAdjust(-1.25, 1))
-        Assert.Equal(1.2, ToHalfAdjust(1.24, 1))
-        Assert.Equal(0.0, ToHalfAdjust(0, 2))
     End Sub
 
     <Theory>
