@@ -23,6 +23,8 @@ Partial Friend Class FrmMain
 		Dim P_L_TmpFixValue As Double
 		Dim P_w_TmpFixValue As Double
 		Dim P_h_TmpFixValue As Double
+		' Text that is not a number, such as a lone ".", leaves its value at 0 as an empty box does.
+		On Error Resume Next
 
 		If Txt_ang_f.Text <> "" Then
 			P_f_TmpFixValue = CDbl(Txt_ang_f.Text)
@@ -67,14 +69,14 @@ Partial Friend Class FrmMain
 
 					' The angle is built from the width already stored in column 1, not
 					' recomputed. Half of it over the distance goes through Atan to give radians.
-					P_D_F_L_w(i, 4) = ToHalfAdjust(System.Math.Atan(P_D_F_L_w(i, 1) / 2 / P_L_TmpFixValue), 3)
-					' Radians become degrees with 3.1415 as the constant and are doubled for the
-					' full angle. A width of 600 at L = 1000 gives about 33.4.
-					P_D_F_L_w(i, 4) = ToHalfAdjust(180 * P_D_F_L_w(i, 4) / 3.1415 * 2, 1)
-					P_D_F_L_w(i, 5) = ToHalfAdjust(System.Math.Atan(P_D_F_L_w(i, 2) / 2 / P_L_TmpFixValue), 3)
-					P_D_F_L_w(i, 5) = ToHalfAdjust(180 * P_D_F_L_w(i, 5) / 3.1415 * 2, 1)
-					P_D_F_L_w(i, 6) = ToHalfAdjust(System.Math.Atan(P_D_F_L_w(i, 3) / 2 / P_L_TmpFixValue), 3)
-					P_D_F_L_w(i, 6) = ToHalfAdjust(180 * P_D_F_L_w(i, 6) / 3.1415 * 2, 1)
+					P_D_F_L_w(i, 4) = System.Math.Atan(P_D_F_L_w(i, 1) / 2 / P_L_TmpFixValue)
+					' Radians become degrees and are doubled for the full angle, rounded only
+					' then. A width of 600 at L = 1000 gives 33.4.
+					P_D_F_L_w(i, 4) = ToHalfAdjust(180 * P_D_F_L_w(i, 4) / System.Math.PI * 2, 1)
+					P_D_F_L_w(i, 5) = System.Math.Atan(P_D_F_L_w(i, 2) / 2 / P_L_TmpFixValue)
+					P_D_F_L_w(i, 5) = ToHalfAdjust(180 * P_D_F_L_w(i, 5) / System.Math.PI * 2, 1)
+					P_D_F_L_w(i, 6) = System.Math.Atan(P_D_F_L_w(i, 3) / 2 / P_L_TmpFixValue)
+					P_D_F_L_w(i, 6) = ToHalfAdjust(180 * P_D_F_L_w(i, 6) / System.Math.PI * 2, 1)
 				Next i
 			End If
 
@@ -357,8 +359,9 @@ Partial Friend Class FrmMain
 	
 	
 	''' <summary>
-	''' Warns when the current text with the pending character appended falls outside the camera's F
-	''' range. KeyAscii is never changed here, so the key is still accepted after the message.
+	''' Warns when the current text, less any selection the key replaces, with the pending character
+	''' appended falls outside the camera's F range. KeyAscii is never changed here, so the key is
+	''' still accepted after the message.
 	''' </summary>
 	Private Sub SubMaxMinCheck(ByRef KeyAscii As Short, ByRef Txtobje As System.Windows.Forms.TextBox)
 		
@@ -369,7 +372,7 @@ Partial Friend Class FrmMain
 		Dim str_Txtobje As String
 		Dim sng_num As Single
 		
-		str_Txtobje = Txtobje.Text
+		str_Txtobje = Txtobje.Text.Remove(Txtobje.SelectionStart, Txtobje.SelectionLength)
 		
 		' An empty box is not checked, so the first character typed is never range tested. Empty
 		' limits also turn the check off.

@@ -353,6 +353,10 @@ Partial Friend Class FrmMain
             Exit Sub
         End If
 
+        ' Text that is not a number, such as a lone ".", fails its CDbl conversion below and
+        ' shows "NULL" through ERR_ROUTIN.
+        On Error GoTo ERR_ROUTIN
+
         If Txtillumination_M0.Text <> "" Then
             double_M = CDbl(Txtillumination_M0.Text)
         End If
@@ -364,10 +368,6 @@ Partial Friend Class FrmMain
         If Txt_F1.Text <> "" Then
             doublef1 = CDbl(Txt_F1.Text)
         End If
-
-        ' Only errors raised from here on reach ERR_ROUTIN. The CDbl conversions above come before
-        ' this line.
-        On Error GoTo ERR_ROUTIN
 
         ' Illumination scales with the square of the focal-length ratio. For example, M0 = 10, F0
         ' = 4 and F1 = 8 give 10 * (8/4)^2 = 40.00.
@@ -390,6 +390,8 @@ ERR_ROUTIN:
     '#######################################################
     Private Sub SubCaluWL_f()
         Dim dblW, dblL, dblH, dblF_2, dblF_3, dblF_4 As Double
+        ' Text that is not a number, such as a lone ".", leaves its value at 0 as an empty box does.
+        On Error Resume Next
         If TxtWandL_W.Text <> "" Then dblW = CDbl(TxtWandL_W.Text)
         If TxtWandL_L.Text <> "" Then
             dblL = CDbl(TxtWandL_L.Text)
@@ -422,9 +424,9 @@ ERR_ROUTIN:
         ElseIf dblH > 0 Then
             If TxtWandL_L.Text <> "" Then
                 dblL = CDbl(TxtWandL_L.Text)
-                dblF_4 = ToHalfAdjust(3.6 / dblW * dblL, 1)
-                dblF_3 = ToHalfAdjust(4.8 / dblW * dblL, 1)
-                dblF_2 = ToHalfAdjust(6.4 / dblW * dblL, 1)
+                dblF_4 = ToHalfAdjust(2.7 / dblH * dblL, 1)
+                dblF_3 = ToHalfAdjust(3.6 / dblH * dblL, 1)
+                dblF_2 = ToHalfAdjust(4.8 / dblH * dblL, 1)
             End If
         End If
 
@@ -451,6 +453,8 @@ ERR_ROUTIN:
         Private Sub SubCalufW_L()
             Dim dblW1, dblL1, dblf1, dblH As Double
             Dim dblL_4, dblL_3, dblL_2 As Double
+            ' Text that is not a number, such as a lone ".", leaves its value at 0 as an empty box does.
+            On Error Resume Next
 
             If Txt_L_W.Text <> "" Then
                 dblW1 = CDbl(Txt_L_W.Text)

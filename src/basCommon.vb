@@ -50,11 +50,11 @@ Module basCommon
 
 
     ''' <summary>
-    ''' An upper bound of 35 gives 36 elements, indices 0 to 35. The table sub writes fixed indices,
+    ''' An upper bound of 34 gives 35 elements, indices 0 to 34. The table sub writes fixed indices,
     ''' so a new model needs this bound raised. Before SubInitCameraData runs, and at any index it
     ''' does not assign, elements hold Nothing strings and zero numbers.
     ''' </summary>
-    Public ST_cameraData(35) As CAMERA_INFO
+    Public ST_cameraData(34) As CAMERA_INFO
     ''' <summary>
     ''' A bound of 10 gives 11 lens slots, and SubInitLensData assigns every one of them.
     ''' </summary>
@@ -177,38 +177,38 @@ Module basCommon
         '19 WV-CF284
         ST_cameraData(18).strCameraCode = "WV-CF284" : ST_cameraData(18).strType = "DOME" : ST_cameraData(18).intCCD = 4 : ST_cameraData(18).strF_min = "2.8" : ST_cameraData(18).strF_max = "6.0" : ST_cameraData(18).intPixles_a = 752 : ST_cameraData(18).intPixles_b = 582 : ST_cameraData(18).strPixles_ab = "0.44"
         '20 WV-NW480S
-        ST_cameraData(20).strCameraCode = "WV-NW480S" : ST_cameraData(20).strType = "DOME" : ST_cameraData(20).intCCD = 3 : ST_cameraData(20).strF_min = "3.8" : ST_cameraData(20).strF_max = "8.0" : ST_cameraData(20).intPixles_a = 768 : ST_cameraData(20).intPixles_b = 494 : ST_cameraData(20).strPixles_ab = "0.38"
+        ST_cameraData(19).strCameraCode = "WV-NW480S" : ST_cameraData(19).strType = "DOME" : ST_cameraData(19).intCCD = 3 : ST_cameraData(19).strF_min = "3.8" : ST_cameraData(19).strF_max = "8.0" : ST_cameraData(19).intPixles_a = 768 : ST_cameraData(19).intPixles_b = 494 : ST_cameraData(19).strPixles_ab = "0.38"
         '21 WV-NF284
-        ST_cameraData(21).strCameraCode = "WV-NF284" : ST_cameraData(21).strType = "DOME" : ST_cameraData(21).intCCD = 4 : ST_cameraData(21).strF_min = "2.8" : ST_cameraData(21).strF_max = "10.0" : ST_cameraData(21).intPixles_a = 659 : ST_cameraData(21).intPixles_b = 494 : ST_cameraData(21).strPixles_ab = "0.33"
+        ST_cameraData(20).strCameraCode = "WV-NF284" : ST_cameraData(20).strType = "DOME" : ST_cameraData(20).intCCD = 4 : ST_cameraData(20).strF_min = "2.8" : ST_cameraData(20).strF_max = "10.0" : ST_cameraData(20).intPixles_a = 659 : ST_cameraData(20).intPixles_b = 494 : ST_cameraData(20).strPixles_ab = "0.33"
 
         '22 WV-CW970
-        ST_cameraData(22).strCameraCode = "WV-CW970" : ST_cameraData(22).strType = "PTZ" : ST_cameraData(22).intCCD = 4 : ST_cameraData(22).strF_min = "3.8" : ST_cameraData(22).strF_max = "114.0" : ST_cameraData(22).intPixles_a = 752 : ST_cameraData(22).intPixles_b = 582 : ST_cameraData(22).strPixles_ab = "0.44"
+        ST_cameraData(21).strCameraCode = "WV-CW970" : ST_cameraData(21).strType = "PTZ" : ST_cameraData(21).intCCD = 4 : ST_cameraData(21).strF_min = "3.8" : ST_cameraData(21).strF_max = "114.0" : ST_cameraData(21).intPixles_a = 752 : ST_cameraData(21).intPixles_b = 582 : ST_cameraData(21).strPixles_ab = "0.44"
         '23 WV-CW960(CW960A/B/AH/BH)
-        ST_cameraData(23).strCameraCode = "WV-CW960" : ST_cameraData(23).strType = "PTZ" : ST_cameraData(23).intCCD = 4 : ST_cameraData(23).strF_min = "3.8" : ST_cameraData(23).strF_max = "114.0" : ST_cameraData(23).intPixles_a = 752 : ST_cameraData(23).intPixles_b = 582 : ST_cameraData(23).strPixles_ab = "0.44"
+        ST_cameraData(22).strCameraCode = "WV-CW960" : ST_cameraData(22).strType = "PTZ" : ST_cameraData(22).intCCD = 4 : ST_cameraData(22).strF_min = "3.8" : ST_cameraData(22).strF_max = "114.0" : ST_cameraData(22).intPixles_a = 752 : ST_cameraData(22).intPixles_b = 582 : ST_cameraData(22).strPixles_ab = "0.44"
         '24 WV-CS950(CS950A/B/AH/BH)
-        ST_cameraData(24).strCameraCode = "WV-CS950" : ST_cameraData(24).strType = "PTZ" : ST_cameraData(24).intCCD = 4 : ST_cameraData(24).strF_min = "3.8" : ST_cameraData(24).strF_max = "114.0" : ST_cameraData(24).intPixles_a = 752 : ST_cameraData(24).intPixles_b = 582 : ST_cameraData(24).strPixles_ab = "0.44"
+        ST_cameraData(23).strCameraCode = "WV-CS950" : ST_cameraData(23).strType = "PTZ" : ST_cameraData(23).intCCD = 4 : ST_cameraData(23).strF_min = "3.8" : ST_cameraData(23).strF_max = "114.0" : ST_cameraData(23).intPixles_a = 752 : ST_cameraData(23).intPixles_b = 582 : ST_cameraData(23).strPixles_ab = "0.44"
         '25 WV-CS570
-        ST_cameraData(25).strCameraCode = "WV-CS570" : ST_cameraData(25).strType = "PTZ" : ST_cameraData(25).intCCD = 4 : ST_cameraData(25).strF_min = "3.8" : ST_cameraData(25).strF_max = "114.0" : ST_cameraData(25).intPixles_a = 752 : ST_cameraData(25).intPixles_b = 582 : ST_cameraData(25).strPixles_ab = "0.44"
+        ST_cameraData(24).strCameraCode = "WV-CS570" : ST_cameraData(24).strType = "PTZ" : ST_cameraData(24).intCCD = 4 : ST_cameraData(24).strF_min = "3.8" : ST_cameraData(24).strF_max = "114.0" : ST_cameraData(24).intPixles_a = 752 : ST_cameraData(24).intPixles_b = 582 : ST_cameraData(24).strPixles_ab = "0.44"
         '26 WV-NS202A
-        ST_cameraData(26).strCameraCode = "WV-NS202A" : ST_cameraData(26).strType = "PTZ" : ST_cameraData(26).intCCD = 4 : ST_cameraData(26).strF_min = "3.8" : ST_cameraData(26).strF_max = "83.4" : ST_cameraData(26).intPixles_a = 768 : ST_cameraData(26).intPixles_b = 494 : ST_cameraData(26).strPixles_ab = "0.38"
+        ST_cameraData(25).strCameraCode = "WV-NS202A" : ST_cameraData(25).strType = "PTZ" : ST_cameraData(25).intCCD = 4 : ST_cameraData(25).strF_min = "3.8" : ST_cameraData(25).strF_max = "83.4" : ST_cameraData(25).intPixles_a = 768 : ST_cameraData(25).intPixles_b = 494 : ST_cameraData(25).strPixles_ab = "0.38"
         '27 WV-NS950
-        ST_cameraData(27).strCameraCode = "WV-NS950" : ST_cameraData(27).strType = "PTZ" : ST_cameraData(27).intCCD = 4 : ST_cameraData(27).strF_min = "3.8" : ST_cameraData(27).strF_max = "114.0" : ST_cameraData(27).intPixles_a = 768 : ST_cameraData(27).intPixles_b = 494 : ST_cameraData(27).strPixles_ab = "0.38"
+        ST_cameraData(26).strCameraCode = "WV-NS950" : ST_cameraData(26).strType = "PTZ" : ST_cameraData(26).intCCD = 4 : ST_cameraData(26).strF_min = "3.8" : ST_cameraData(26).strF_max = "114.0" : ST_cameraData(26).intPixles_a = 768 : ST_cameraData(26).intPixles_b = 494 : ST_cameraData(26).strPixles_ab = "0.38"
         '28 WV-NW960
-        ST_cameraData(28).strCameraCode = "WV-NW960" : ST_cameraData(28).strType = "PTZ" : ST_cameraData(28).intCCD = 4 : ST_cameraData(28).strF_min = "3.8" : ST_cameraData(28).strF_max = "114.0" : ST_cameraData(28).intPixles_a = 768 : ST_cameraData(28).intPixles_b = 494 : ST_cameraData(28).strPixles_ab = "0.38"
+        ST_cameraData(27).strCameraCode = "WV-NW960" : ST_cameraData(27).strType = "PTZ" : ST_cameraData(27).intCCD = 4 : ST_cameraData(27).strF_min = "3.8" : ST_cameraData(27).strF_max = "114.0" : ST_cameraData(27).intPixles_a = 768 : ST_cameraData(27).intPixles_b = 494 : ST_cameraData(27).strPixles_ab = "0.38"
         '29 WV-NS320
-        ST_cameraData(29).strCameraCode = "WV-NS320" : ST_cameraData(29).strType = "PTZ" : ST_cameraData(29).intCCD = 4 : ST_cameraData(29).strF_min = "4.2" : ST_cameraData(29).strF_max = "42.0" : ST_cameraData(29).intPixles_a = 752 : ST_cameraData(29).intPixles_b = 582 : ST_cameraData(29).strPixles_ab = "0.44"
+        ST_cameraData(28).strCameraCode = "WV-NS320" : ST_cameraData(28).strType = "PTZ" : ST_cameraData(28).intCCD = 4 : ST_cameraData(28).strF_min = "4.2" : ST_cameraData(28).strF_max = "42.0" : ST_cameraData(28).intPixles_a = 752 : ST_cameraData(28).intPixles_b = 582 : ST_cameraData(28).strPixles_ab = "0.44"
         '30 WV-CZ352
-        ST_cameraData(30).strCameraCode = "WV-CZ352" : ST_cameraData(30).strType = "DOME" : ST_cameraData(30).intCCD = 4 : ST_cameraData(30).strF_min = "3.8" : ST_cameraData(30).strF_max = "83.6" : ST_cameraData(30).intPixles_a = 752 : ST_cameraData(30).intPixles_b = 582 : ST_cameraData(30).strPixles_ab = "0.44"
+        ST_cameraData(29).strCameraCode = "WV-CZ352" : ST_cameraData(29).strType = "DOME" : ST_cameraData(29).intCCD = 4 : ST_cameraData(29).strF_min = "3.8" : ST_cameraData(29).strF_max = "83.6" : ST_cameraData(29).intPixles_a = 752 : ST_cameraData(29).intPixles_b = 582 : ST_cameraData(29).strPixles_ab = "0.44"
         '31 WV-CZ302
-        ST_cameraData(31).strCameraCode = "WV-CZ302" : ST_cameraData(31).strType = "DOME" : ST_cameraData(31).intCCD = 4 : ST_cameraData(31).strF_min = "3.8" : ST_cameraData(31).strF_max = "83.6" : ST_cameraData(31).intPixles_a = 752 : ST_cameraData(31).intPixles_b = 582 : ST_cameraData(31).strPixles_ab = "0.44"
+        ST_cameraData(30).strCameraCode = "WV-CZ302" : ST_cameraData(30).strType = "DOME" : ST_cameraData(30).intCCD = 4 : ST_cameraData(30).strF_min = "3.8" : ST_cameraData(30).strF_max = "83.6" : ST_cameraData(30).intPixles_a = 752 : ST_cameraData(30).intPixles_b = 582 : ST_cameraData(30).strPixles_ab = "0.44"
         '32 WV-NF302
-        ST_cameraData(32).strCameraCode = "WV-NF302" : ST_cameraData(32).strType = "DOME" : ST_cameraData(32).intCCD = 3 : ST_cameraData(32).strF_min = "2.8" : ST_cameraData(32).strF_max = "10.0" : ST_cameraData(32).intPixles_a = 1296 : ST_cameraData(32).intPixles_b = 976 : ST_cameraData(32).strPixles_ab = "1.26"
+        ST_cameraData(31).strCameraCode = "WV-NF302" : ST_cameraData(31).strType = "DOME" : ST_cameraData(31).intCCD = 3 : ST_cameraData(31).strF_min = "2.8" : ST_cameraData(31).strF_max = "10.0" : ST_cameraData(31).intPixles_a = 1296 : ST_cameraData(31).intPixles_b = 976 : ST_cameraData(31).strPixles_ab = "1.26"
         '33 WV-NP304
-        ST_cameraData(33).strCameraCode = "WV-NP304" : ST_cameraData(33).strType = "BOX" : ST_cameraData(33).intCCD = 3 : ST_cameraData(33).strF_min = "0" : ST_cameraData(33).strF_max = "0" : ST_cameraData(33).intPixles_a = 1296 : ST_cameraData(33).intPixles_b = 976 : ST_cameraData(33).strPixles_ab = "1.26"
+        ST_cameraData(32).strCameraCode = "WV-NP304" : ST_cameraData(32).strType = "BOX" : ST_cameraData(32).intCCD = 3 : ST_cameraData(32).strF_min = "0" : ST_cameraData(32).strF_max = "0" : ST_cameraData(32).intPixles_a = 1296 : ST_cameraData(32).intPixles_b = 976 : ST_cameraData(32).strPixles_ab = "1.26"
         '34 WV-CW380
-        ST_cameraData(34).strCameraCode = "WV-CW380" : ST_cameraData(34).strType = "BOX" : ST_cameraData(34).intCCD = 3 : ST_cameraData(34).strF_min = "5.0" : ST_cameraData(34).strF_max = "40.0" : ST_cameraData(34).intPixles_a = 752 : ST_cameraData(34).intPixles_b = 582 : ST_cameraData(34).strPixles_ab = "0.44"
+        ST_cameraData(33).strCameraCode = "WV-CW380" : ST_cameraData(33).strType = "BOX" : ST_cameraData(33).intCCD = 3 : ST_cameraData(33).strF_min = "5.0" : ST_cameraData(33).strF_max = "40.0" : ST_cameraData(33).intPixles_a = 752 : ST_cameraData(33).intPixles_b = 582 : ST_cameraData(33).strPixles_ab = "0.44"
         '35 WV-CL930
-        ST_cameraData(35).strCameraCode = "WV-CL930" : ST_cameraData(35).strType = "BOX" : ST_cameraData(35).intCCD = 2 : ST_cameraData(35).strF_min = "0" : ST_cameraData(35).strF_max = "0" : ST_cameraData(35).intPixles_a = 752 : ST_cameraData(35).intPixles_b = 582 : ST_cameraData(35).strPixles_ab = "0.44"
+        ST_cameraData(34).strCameraCode = "WV-CL930" : ST_cameraData(34).strType = "BOX" : ST_cameraData(34).intCCD = 2 : ST_cameraData(34).strF_min = "0" : ST_cameraData(34).strF_max = "0" : ST_cameraData(34).intPixles_a = 752 : ST_cameraData(34).intPixles_b = 582 : ST_cameraData(34).strPixles_ab = "0.44"
 
     End Sub
 

@@ -9,7 +9,8 @@ Public Class JobTests
             Assert.Equal("LensCalculater", form.Text)
             Assert.Equal(New System.Drawing.Size(521, 272), form.Image1.Image.Size)
             Assert.Equal(16, form.Icon.Width)
-            Assert.Equal("WV-CL930", ST_cameraData(35).strCameraCode)
+            Assert.Equal("WV-CL930", ST_cameraData(34).strCameraCode)
+            Assert.All(ST_cameraData, Sub(camera) Assert.NotNull(camera.strType))
             Assert.Equal("WV-LZ80/2", ST_lensData(10).strLensCode)
             Assert.False(form.FraCameraSlect.Enabled)
             Assert.False(form.OptCameraType(0).Enabled)
@@ -26,6 +27,11 @@ Public Class JobTests
             Assert.Equal("NULL", form.Txtillumination_M1.Text)
             Type(form.Txt_F1, "8")
             Assert.Equal("40.00", form.Txtillumination_M1.Text)
+            ' "8." less its 8 leaves a lone point, which is no number.
+            Type(form.Txt_F1, ".")
+            form.Txt_F1.Select(0, 1)
+            Type(form.Txt_F1, ChrW(8))
+            Assert.Equal("NULL", form.Txtillumination_M1.Text)
         End Using
     End Sub
 
@@ -38,6 +44,10 @@ Public Class JobTests
             Assert.Equal("7.5", form.lbl_f_4(1).Text)
             Assert.Equal("10.0", form.lbl_f_3(1).Text)
             Assert.Equal("13.3", form.lbl_f_2(1).Text)
+            Type(form.TxtWandL_L, ".")
+            form.TxtWandL_L.Select(0, 2)
+            Type(form.TxtWandL_L, ChrW(8))
+            Assert.Equal("0.0", form.lbl_f_3(1).Text)
         End Using
     End Sub
 
@@ -50,6 +60,10 @@ Public Class JobTests
             Assert.Equal("13.3", form.lbl_L_4(1).Text)
             Assert.Equal("10.0", form.Lbl_L3(1).Text)
             Assert.Equal("7.5", form.lbl_L_2(1).Text)
+            Type(form.Txt_L_W, ".")
+            form.Txt_L_W.Select(0, 2)
+            Type(form.Txt_L_W, ChrW(8))
+            Assert.Equal("0.0", form.Lbl_L3(1).Text)
         End Using
     End Sub
 
@@ -60,9 +74,13 @@ Public Class JobTests
             Assert.Equal("0", form.Lbl_angle_3(1).Text)
             Type(form.Txt_ang_L, "1000")
             Dim row = Enumerable.Range(1, 6).Select(Function(i) form.Lbl_angle_3(CShort(i)).Text)
-            Assert.Equal({"600.0", "450.0", "750.0", "33.3", "25.3", "41.1"}, row)
+            Assert.Equal({"600.0", "450.0", "750.0", "33.4", "25.4", "41.1"}, row)
             Assert.Equal("450.0", form.Lbl_angle_4(1).Text)
             Assert.Equal("800.0", form.Lbl_angle_2(1).Text)
+            Type(form.Txt_ang_f, ".")
+            form.Txt_ang_f.Select(0, 1)
+            Type(form.Txt_ang_f, ChrW(8))
+            Assert.Equal("0", form.Lbl_angle_3(1).Text)
         End Using
     End Sub
 
@@ -98,6 +116,9 @@ Public Class JobTests
             form.Txt_ang_f.Text = ""
             Assert.Equal(0, MessageBoxesDuring(Sub() Type(form.Txt_ang_f, "12")))
             Assert.Equal(1, MessageBoxesDuring(Sub() Type(form.Txt_ang_f, "0")))
+            ' As on entering the box, the whole text is selected and the key replaces it.
+            form.Txt_ang_f.SelectAll()
+            Assert.Equal(0, MessageBoxesDuring(Sub() Type(form.Txt_ang_f, "5")))
             form.Txt_L_f.Text = ""
             Assert.Equal(1, MessageBoxesDuring(Sub() Type(form.Txt_L_f, "2.")))
         End Using
