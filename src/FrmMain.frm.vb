@@ -488,10 +488,10 @@ ERR_ROUTIN:
                     dblL_2 = ToHalfAdjust((dblf1 / (6.4) * dblW1), 1)
                 End If
             ElseIf dblH > 0 Then
-                If Txt_L_W.Text <> "" Then
-                    dblL_4 = ToHalfAdjust((dblf1 / (3.6) * dblW1), 1)
-                    dblL_3 = ToHalfAdjust((dblf1 / (4.8) * dblW1), 1)
-                    dblL_2 = ToHalfAdjust((dblf1 / (6.4) * dblW1), 1)
+                If Txt_L_H.Text <> "" Then
+                    dblL_4 = ToHalfAdjust((dblf1 / (2.7) * dblH), 1)
+                    dblL_3 = ToHalfAdjust((dblf1 / (3.6) * dblH), 1)
+                    dblL_2 = ToHalfAdjust((dblf1 / (4.8) * dblH), 1)
                 End If
             End If
             If Val(str_P_CCD) > 1 Then
