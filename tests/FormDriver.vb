@@ -33,6 +33,13 @@ Public Module FormDriver
         Next
     End Sub
 
+    ''' <summary>Types a point after the number, then deletes the number: "8." less its 8 is no number.</summary>
+    Friend Sub LeaveALonePoint(ByVal box As TextBox)
+        Type(box, ".")
+        box.Select(0, box.TextLength - 1)
+        Type(box, ChrW(8))
+    End Sub
+
     ''' <summary>A mouse click on a check box or radio button.</summary>
     Friend Sub Click(ByVal control As Control)
         OnClick.Invoke(control, New Object() {EventArgs.Empty})

@@ -27,10 +27,7 @@ Public Class JobTests
             Assert.Equal("NULL", form.Txtillumination_M1.Text)
             Type(form.Txt_F1, "8")
             Assert.Equal("40.00", form.Txtillumination_M1.Text)
-            ' "8." less its 8 leaves a lone point, which is no number.
-            Type(form.Txt_F1, ".")
-            form.Txt_F1.Select(0, 1)
-            Type(form.Txt_F1, ChrW(8))
+            LeaveALonePoint(form.Txt_F1)
             Assert.Equal("NULL", form.Txtillumination_M1.Text)
         End Using
     End Sub
@@ -44,9 +41,7 @@ Public Class JobTests
             Assert.Equal("7.5", form.lbl_f_4(1).Text)
             Assert.Equal("10.0", form.lbl_f_3(1).Text)
             Assert.Equal("13.3", form.lbl_f_2(1).Text)
-            Type(form.TxtWandL_L, ".")
-            form.TxtWandL_L.Select(0, 2)
-            Type(form.TxtWandL_L, ChrW(8))
+            LeaveALonePoint(form.TxtWandL_L)
             Assert.Equal("0.0", form.lbl_f_3(1).Text)
         End Using
     End Sub
@@ -60,9 +55,7 @@ Public Class JobTests
             Assert.Equal("13.3", form.lbl_L_4(1).Text)
             Assert.Equal("10.0", form.Lbl_L3(1).Text)
             Assert.Equal("7.5", form.lbl_L_2(1).Text)
-            Type(form.Txt_L_W, ".")
-            form.Txt_L_W.Select(0, 2)
-            Type(form.Txt_L_W, ChrW(8))
+            LeaveALonePoint(form.Txt_L_W)
             Assert.Equal("0.0", form.Lbl_L3(1).Text)
         End Using
     End Sub
@@ -77,9 +70,7 @@ Public Class JobTests
             Assert.Equal({"600.0", "450.0", "750.0", "33.4", "25.4", "41.1"}, row)
             Assert.Equal("450.0", form.Lbl_angle_4(1).Text)
             Assert.Equal("800.0", form.Lbl_angle_2(1).Text)
-            Type(form.Txt_ang_f, ".")
-            form.Txt_ang_f.Select(0, 1)
-            Type(form.Txt_ang_f, ChrW(8))
+            LeaveALonePoint(form.Txt_ang_f)
             Assert.Equal("0", form.Lbl_angle_3(1).Text)
         End Using
     End Sub
