@@ -395,10 +395,10 @@ Partial Friend Class FrmMain
 		' Under Option Strict Off the limit string is compared as a number. For example, text "1"
 		' plus key "6" tests 16 against the maximum.
 		If Val(str_Txtobje & str_Chr) > str_P_fMax Then
-			MsgBox("MAX of F value of the camera has been exceeded. Please rewrite correct num.")
+			MsgBox(F_MAX_OVER)
 			Exit Sub
 		ElseIf Val(str_Txtobje & str_Chr) < str_P_fMin Then 
-			MsgBox("MIN of F value of the camera has been exceeded. Please rewrite correct num.")
+			MsgBox(F_MIN_OVER)
 			Exit Sub
 		End If
 	End Sub

@@ -56,12 +56,12 @@ Partial Friend Class FrmMain
     End Sub
 
     Private Sub SubLensInfoInit()
-        Lblccd.Text = "/CCD尺寸        :"
-        Lblfmax.Text = "/最大焦距[mm]:"
-        Lblfmin.Text = "/最小焦距[mm]:"
-        LblPic_a.Text = "/有效像素 a      :"
-        LblPic_b.Text = "/有效像素 b      :"
-        LblPic_ab.Text = "/（a*b）/1百万 :"
+        Lblccd.Text = LBL_CCD
+        Lblfmax.Text = LBL_FMAX
+        Lblfmin.Text = LBL_FMIN
+        LblPic_a.Text = LBL_PIXEL_A
+        LblPic_b.Text = LBL_PIXEL_B
+        LblPic_ab.Text = LBL_PIXEL_AB
     End Sub
 
     Private Sub SubLensSelectInit()
@@ -120,10 +120,10 @@ Partial Friend Class FrmMain
                     Call SubCauMaskOtherInfo(ST_cameraData(i).intCCD)
 
                     ' The CCD size is shown as a fraction, so intCCD = 3 displays as "1/3".
-                    Lblccd.Text = "/CCD尺寸        :" & "1/" & Trim(Str(ST_cameraData(i).intCCD))
-                    LblPic_a.Text = "/有效像素 a      :" & Trim(Str(ST_cameraData(i).intPixles_a))
-                    LblPic_b.Text = "/有效像素 b      :" & Trim(Str(ST_cameraData(i).intPixles_b))
-                    LblPic_ab.Text = "/（a*b）/1百万 :" & Trim(ST_cameraData(i).strPixles_ab)
+                    Lblccd.Text = LBL_CCD & "1/" & Trim(Str(ST_cameraData(i).intCCD))
+                    LblPic_a.Text = LBL_PIXEL_A & Trim(Str(ST_cameraData(i).intPixles_a))
+                    LblPic_b.Text = LBL_PIXEL_B & Trim(Str(ST_cameraData(i).intPixles_b))
+                    LblPic_ab.Text = LBL_PIXEL_AB & Trim(ST_cameraData(i).strPixles_ab)
 
 
                     ' These three models get the single lens ST_lensData(4), preselected.
@@ -141,8 +141,8 @@ Partial Friend Class FrmMain
                         Txt_ang_f.Text = str_P_fMin
                         Txt_L_f.Text = str_P_fMin
 
-                        Lblfmax.Text = "/最大焦距[mm]:" & Trim(str_P_fMax)
-                        Lblfmin.Text = "/最小焦距[mm]:" & Trim(str_P_fMin)
+                        Lblfmax.Text = LBL_FMAX & Trim(str_P_fMax)
+                        Lblfmin.Text = LBL_FMIN & Trim(str_P_fMin)
                     End If
 
                     ' Only the first camera whose code matches is used. Later entries with the
@@ -152,12 +152,12 @@ Partial Friend Class FrmMain
                 End If
                 Call Sub_lbl_ON()
                 Call Sub_lbl_OFF(ST_cameraData(i).intCCD)
-                Lblccd.Text = "/CCD尺寸        :" & "1/" & Trim(Str(ST_cameraData(i).intCCD))
-                Lblfmax.Text = "/最大焦距[mm]:" & Trim(ST_cameraData(i).strF_max)
-                Lblfmin.Text = "/最小焦距[mm]:" & Trim(ST_cameraData(i).strF_min)
-                LblPic_a.Text = "/有效像素 a      :" & Trim(Str(ST_cameraData(i).intPixles_a))
-                LblPic_b.Text = "/有效像素 b      :" & Trim(Str(ST_cameraData(i).intPixles_b))
-                LblPic_ab.Text = "/（a*b）/1百万 :" & Trim(ST_cameraData(i).strPixles_ab)
+                Lblccd.Text = LBL_CCD & "1/" & Trim(Str(ST_cameraData(i).intCCD))
+                Lblfmax.Text = LBL_FMAX & Trim(ST_cameraData(i).strF_max)
+                Lblfmin.Text = LBL_FMIN & Trim(ST_cameraData(i).strF_min)
+                LblPic_a.Text = LBL_PIXEL_A & Trim(Str(ST_cameraData(i).intPixles_a))
+                LblPic_b.Text = LBL_PIXEL_B & Trim(Str(ST_cameraData(i).intPixles_b))
+                LblPic_ab.Text = LBL_PIXEL_AB & Trim(ST_cameraData(i).strPixles_ab)
                 str_P_CCD = ST_cameraData(i).intCCD
                 str_P_fMin = ST_cameraData(i).strF_min
                 str_P_fMax = ST_cameraData(i).strF_max
@@ -276,8 +276,8 @@ Partial Friend Class FrmMain
             ' Only the first lens whose code matches is used. Its focal range and CCD replace any
             ' values taken from the camera.
             If strLens_Dim = ST_lensData(i).strLensCode Then
-                Lblfmax.Text = "/最大焦距[mm]:" & Trim(ST_lensData(i).strF_max)
-                Lblfmin.Text = "/最小焦距[mm]:" & Trim(ST_lensData(i).strF_min)
+                Lblfmax.Text = LBL_FMAX & Trim(ST_lensData(i).strF_max)
+                Lblfmin.Text = LBL_FMIN & Trim(ST_lensData(i).strF_min)
                 str_P_fMin = ST_lensData(i).strF_min
                 str_P_fMax = ST_lensData(i).strF_max
                 str_P_CCD = ST_lensData(i).intCCD

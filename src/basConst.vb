@@ -1,7 +1,7 @@
 Module basConst
 	Public Const LBL_CCD As String = "/CCD尺寸        :"
-	Public Const LBL_FMAN As String = "/最小焦距[mm]:"
-	Public Const LBL_FMiN As String = "/最大焦距[mm]:"
+	Public Const LBL_FMIN As String = "/最小焦距[mm]:"
+	Public Const LBL_FMAX As String = "/最大焦距[mm]:"
 	Public Const LBL_PIXEL_A As String = "/有效像素 a      :"
 	Public Const LBL_PIXEL_B As String = "/有效像素 b      :"
 	Public Const LBL_PIXEL_AB As String = "/（a*b）/1百万 :"
