@@ -48,17 +48,17 @@ Partial Friend Class FrmMain
 				For i = 4 To 2 Step -1
 					Select Case i
 						Case 2
-							P_h = 4.8
-							P_w = 6.4
-							P_L = 8
+							P_h = CCD2_B
+							P_w = CCD2_A
+							P_L = CCD2_Dia
 						Case 3
-							P_h = 3.6
-							P_w = 4.8
-							P_L = 6
+							P_h = CCD3_B
+							P_w = CCD3_A
+							P_L = CCD3_Dia
 						Case 4
-							P_h = 2.7
-							P_w = 3.6
-							P_L = 4.5
+							P_h = CCD4_B
+							P_w = CCD4_A
+							P_L = CCD4_Dia
 					End Select
 					' Visible size is sensor size divided by focal length, times distance, in the
 					' unit of the distance field. For example, the 4.8 x 3.6 sensor with f = 8 and

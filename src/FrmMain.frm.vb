@@ -414,19 +414,19 @@ ERR_ROUTIN:
         If dblW > 0 Then
             If TxtWandL_L.Text <> "" Then
                 dblL = CDbl(TxtWandL_L.Text)
-                ' Focal length = constant / scene width * distance, one constant per sensor size.
+                ' Focal length = sensor width / scene width * distance, for each sensor size.
                 ' For example, W = 4.8 and L = 10 give f_3 = 4.8 / 4.8 * 10 = 10.0 and f_4 = 3.6 /
                 ' 4.8 * 10 = 7.5.
-                dblF_4 = ToHalfAdjust(3.6 / dblW * dblL, 1)
-                dblF_3 = ToHalfAdjust(4.8 / dblW * dblL, 1)
-                dblF_2 = ToHalfAdjust(6.4 / dblW * dblL, 1)
+                dblF_4 = ToHalfAdjust(CCD4_A / dblW * dblL, 1)
+                dblF_3 = ToHalfAdjust(CCD3_A / dblW * dblL, 1)
+                dblF_2 = ToHalfAdjust(CCD2_A / dblW * dblL, 1)
             End If
         ElseIf dblH > 0 Then
             If TxtWandL_L.Text <> "" Then
                 dblL = CDbl(TxtWandL_L.Text)
-                dblF_4 = ToHalfAdjust(2.7 / dblH * dblL, 1)
-                dblF_3 = ToHalfAdjust(3.6 / dblH * dblL, 1)
-                dblF_2 = ToHalfAdjust(4.8 / dblH * dblL, 1)
+                dblF_4 = ToHalfAdjust(CCD4_B / dblH * dblL, 1)
+                dblF_3 = ToHalfAdjust(CCD3_B / dblH * dblL, 1)
+                dblF_2 = ToHalfAdjust(CCD2_B / dblH * dblL, 1)
             End If
         End If
 
@@ -480,18 +480,18 @@ ERR_ROUTIN:
 
             If dblW1 > 0 Then
                 If Txt_L_W.Text <> "" Then
-                    ' Distance = focal length / constant * scene width, the inverse of
+                    ' Distance = focal length / sensor width * scene width, the inverse of
                     ' SubCaluWL_f. For example, f = 4.8 and W = 10 give L_3 = 10.0 and L_2 = 4.8 /
                     ' 6.4 * 10 = 7.5.
-                    dblL_4 = ToHalfAdjust((dblf1 / (3.6) * dblW1), 1)
-                    dblL_3 = ToHalfAdjust((dblf1 / (4.8) * dblW1), 1)
-                    dblL_2 = ToHalfAdjust((dblf1 / (6.4) * dblW1), 1)
+                    dblL_4 = ToHalfAdjust((dblf1 / CCD4_A * dblW1), 1)
+                    dblL_3 = ToHalfAdjust((dblf1 / CCD3_A * dblW1), 1)
+                    dblL_2 = ToHalfAdjust((dblf1 / CCD2_A * dblW1), 1)
                 End If
             ElseIf dblH > 0 Then
                 If Txt_L_H.Text <> "" Then
-                    dblL_4 = ToHalfAdjust((dblf1 / (2.7) * dblH), 1)
-                    dblL_3 = ToHalfAdjust((dblf1 / (3.6) * dblH), 1)
-                    dblL_2 = ToHalfAdjust((dblf1 / (4.8) * dblH), 1)
+                    dblL_4 = ToHalfAdjust((dblf1 / CCD4_B * dblH), 1)
+                    dblL_3 = ToHalfAdjust((dblf1 / CCD3_B * dblH), 1)
+                    dblL_2 = ToHalfAdjust((dblf1 / CCD2_B * dblH), 1)
                 End If
             End If
             If Val(str_P_CCD) > 1 Then
