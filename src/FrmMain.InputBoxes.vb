@@ -10,32 +10,28 @@ Partial Friend Class FrmMain
 	Private Sub SubCalufL_angle()
 
 		Dim i As Short
-		Dim str_CCD As String
 
-		Dim P_f As Double
-		Dim P_L As Double
+		Dim P_d As Double
 		Dim P_w As Double
 		Dim P_h As Double
 		' Rows 2 to 4 are the three sensor sizes and columns 1 to 6 hold width, height, diagonal,
 		' then the angle for each of them. Row 0, row 1 and column 0 stay unused.
-		Dim P_D_F_L_w(4, 6) As Double
-		Dim P_f_TmpFixValue As Double
-		Dim P_L_TmpFixValue As Double
-		Dim P_w_TmpFixValue As Double
-		Dim P_h_TmpFixValue As Double
+		Dim P_view(4, 6) As Double
+		Dim P_f As Double
+		Dim P_L As Double
 		' Text that is not a number, such as a lone ".", leaves its value at 0 as an empty box does.
 		On Error Resume Next
 
 		If Txt_ang_f.Text <> "" Then
-			P_f_TmpFixValue = CDbl(Txt_ang_f.Text)
+			P_f = CDbl(Txt_ang_f.Text)
 		End If
 		If Txt_ang_L.Text <> "" Then
-			P_L_TmpFixValue = CDbl(Txt_ang_L.Text)
+			P_L = CDbl(Txt_ang_L.Text)
 		End If
 
 		' An empty field leaves its value at 0. Either value being 0 sets every result label to 0
 		' and skips the division by the focal length.
-		If (P_f_TmpFixValue = 0 Or P_L_TmpFixValue = 0) Then
+		If (P_f = 0 Or P_L = 0) Then
 			For i = 1 To 6
 				Lbl_angle_4(i).Text = 0
 				Lbl_angle_3(i).Text = 0
@@ -43,40 +39,40 @@ Partial Friend Class FrmMain
 			Next i
 		Else
 			If Txt_ang_f.Text <> "" And Txt_ang_L.Text <> "" Then
-				P_f_TmpFixValue = CDbl(Txt_ang_f.Text)
-				P_L_TmpFixValue = CDbl(Txt_ang_L.Text)
+				P_f = CDbl(Txt_ang_f.Text)
+				P_L = CDbl(Txt_ang_L.Text)
 				For i = 4 To 2 Step -1
 					Select Case i
 						Case 2
 							P_h = CCD2_B
 							P_w = CCD2_A
-							P_L = CCD2_Dia
+							P_d = CCD2_Dia
 						Case 3
 							P_h = CCD3_B
 							P_w = CCD3_A
-							P_L = CCD3_Dia
+							P_d = CCD3_Dia
 						Case 4
 							P_h = CCD4_B
 							P_w = CCD4_A
-							P_L = CCD4_Dia
+							P_d = CCD4_Dia
 					End Select
 					' Visible size is sensor size divided by focal length, times distance, in the
 					' unit of the distance field. For example, the 4.8 x 3.6 sensor with f = 8 and
 					' L = 1000 gives width 600, height 450 and diagonal 750.
-					P_D_F_L_w(i, 1) = ToHalfAdjust((P_w / P_f_TmpFixValue) * P_L_TmpFixValue, 1)
-					P_D_F_L_w(i, 2) = ToHalfAdjust((P_h / P_f_TmpFixValue) * P_L_TmpFixValue, 1)
-					P_D_F_L_w(i, 3) = ToHalfAdjust((P_L / P_f_TmpFixValue) * P_L_TmpFixValue, 1)
+					P_view(i, 1) = ToHalfAdjust((P_w / P_f) * P_L, 1)
+					P_view(i, 2) = ToHalfAdjust((P_h / P_f) * P_L, 1)
+					P_view(i, 3) = ToHalfAdjust((P_d / P_f) * P_L, 1)
 
 					' The angle is built from the width already stored in column 1, not
 					' recomputed. Half of it over the distance goes through Atan to give radians.
-					P_D_F_L_w(i, 4) = System.Math.Atan(P_D_F_L_w(i, 1) / 2 / P_L_TmpFixValue)
+					P_view(i, 4) = System.Math.Atan(P_view(i, 1) / 2 / P_L)
 					' Radians become degrees and are doubled for the full angle, rounded only
 					' then. A width of 600 at L = 1000 gives 33.4.
-					P_D_F_L_w(i, 4) = ToHalfAdjust(180 * P_D_F_L_w(i, 4) / System.Math.PI * 2, 1)
-					P_D_F_L_w(i, 5) = System.Math.Atan(P_D_F_L_w(i, 2) / 2 / P_L_TmpFixValue)
-					P_D_F_L_w(i, 5) = ToHalfAdjust(180 * P_D_F_L_w(i, 5) / System.Math.PI * 2, 1)
-					P_D_F_L_w(i, 6) = System.Math.Atan(P_D_F_L_w(i, 3) / 2 / P_L_TmpFixValue)
-					P_D_F_L_w(i, 6) = ToHalfAdjust(180 * P_D_F_L_w(i, 6) / System.Math.PI * 2, 1)
+					P_view(i, 4) = ToHalfAdjust(180 * P_view(i, 4) / System.Math.PI * 2, 1)
+					P_view(i, 5) = System.Math.Atan(P_view(i, 2) / 2 / P_L)
+					P_view(i, 5) = ToHalfAdjust(180 * P_view(i, 5) / System.Math.PI * 2, 1)
+					P_view(i, 6) = System.Math.Atan(P_view(i, 3) / 2 / P_L)
+					P_view(i, 6) = ToHalfAdjust(180 * P_view(i, 6) / System.Math.PI * 2, 1)
 				Next i
 			End If
 
@@ -84,26 +80,25 @@ Partial Friend Class FrmMain
 			' their earlier text. Only "2", "3" and "4" match a row, so any other value above 1
 			' updates nothing. An empty or lower choice refreshes all three rows.
 			If Val(str_P_CCD) > 1 Then
-				str_CCD = str_P_CCD
-				Select Case str_CCD
+				Select Case str_P_CCD
 					Case "4"
 						For i = 1 To 6
-							Lbl_angle_4(i).Text = VB6.Format(P_D_F_L_w(4, i), "##0.0")
+							Lbl_angle_4(i).Text = VB6.Format(P_view(4, i), "##0.0")
 						Next i
 					Case "3"
 						For i = 1 To 6
-							Lbl_angle_3(i).Text = VB6.Format(P_D_F_L_w(3, i), "##0.0")
+							Lbl_angle_3(i).Text = VB6.Format(P_view(3, i), "##0.0")
 						Next i
 					Case "2"
 						For i = 1 To 6
-							Lbl_angle_2(i).Text = VB6.Format(P_D_F_L_w(2, i), "##0.0")
+							Lbl_angle_2(i).Text = VB6.Format(P_view(2, i), "##0.0")
 						Next i
 				End Select
 			Else
 				For i = 1 To 6
-					Lbl_angle_4(i).Text = VB6.Format(P_D_F_L_w(4, i), "##0.0")
-					Lbl_angle_3(i).Text = VB6.Format(P_D_F_L_w(3, i), "##0.0")
-					Lbl_angle_2(i).Text = VB6.Format(P_D_F_L_w(2, i), "##0.0")
+					Lbl_angle_4(i).Text = VB6.Format(P_view(4, i), "##0.0")
+					Lbl_angle_3(i).Text = VB6.Format(P_view(3, i), "##0.0")
+					Lbl_angle_2(i).Text = VB6.Format(P_view(2, i), "##0.0")
 				Next i
 			End If
 		End If
