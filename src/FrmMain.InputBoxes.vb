@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports VB = Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.Compatibility
 
 Partial Friend Class FrmMain
@@ -360,12 +359,8 @@ Partial Friend Class FrmMain
 	''' </summary>
 	Private Sub SubMaxMinCheck(ByRef KeyAscii As Short, ByRef Txtobje As System.Windows.Forms.TextBox)
 		
-		Dim i As Short
 		Dim str_Chr As String
-		Dim Max_f As Single
-		Dim Min_f As Single
 		Dim str_Txtobje As String
-		Dim sng_num As Single
 		
 		str_Txtobje = Txtobje.Text.Remove(Txtobje.SelectionStart, Txtobje.SelectionLength)
 		
@@ -382,10 +377,7 @@ Partial Friend Class FrmMain
 			Exit Sub
 		End If
 		
-		i = KeyAscii
 		str_Chr = Chr(KeyAscii)
-		Max_f = Val(str_P_fMax)
-		Min_f = Val(str_P_fMin)
 		
 		' Under Option Strict Off the limit string is compared as a number. For example, text "1"
 		' plus key "6" tests 16 against the maximum.

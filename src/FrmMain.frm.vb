@@ -5,8 +5,6 @@ Partial Friend Class FrmMain
     Inherits System.Windows.Forms.Form
 
     Private Sub ChkCameraSelect_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ChkCameraSelect.CheckStateChanged
-        Dim i As Short
-
         ' Unchecking disables and empties the selection, then recomputes the results without a
         ' chosen sensor size.
         If ChkCameraSelect.CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -97,7 +95,7 @@ Partial Friend Class FrmMain
 
         LstLens.Items.Clear()
         SubLensInfoInit()
-        strCamera_Dim = VB6.GetItemString((LstCamera), LstCamera.SelectedIndex)
+        strCamera_Dim = VB6.GetItemString(LstCamera, LstCamera.SelectedIndex)
         For i = 0 To UBound(ST_cameraData)
 
             If strCamera_Dim = ST_cameraData(i).strCameraCode Then
@@ -181,25 +179,25 @@ Partial Friend Class FrmMain
         Select Case intCCD
             Case 4
                 For i = 1 To 6
-                    Lbl_angle_3(i).Text = CStr(0)
-                    Lbl_angle_2(i).Text = CStr(0)
+                    Lbl_angle_3(i).Text = "0"
+                    Lbl_angle_2(i).Text = "0"
                 Next i
-                Lbl_L3(1).Text = CStr(0)
-                lbl_L_2(1).Text = CStr(0)
+                Lbl_L3(1).Text = "0"
+                lbl_L_2(1).Text = "0"
             Case 3
                 For i = 1 To 6
-                    Lbl_angle_4(i).Text = CStr(0)
-                    Lbl_angle_2(i).Text = CStr(0)
+                    Lbl_angle_4(i).Text = "0"
+                    Lbl_angle_2(i).Text = "0"
                 Next i
-                lbl_L_2(1).Text = CStr(0)
-                lbl_L_4(1).Text = CStr(0)
+                lbl_L_2(1).Text = "0"
+                lbl_L_4(1).Text = "0"
             Case 2
                 For i = 1 To 6
-                    Lbl_angle_4(i).Text = CStr(0)
-                    Lbl_angle_3(i).Text = CStr(0)
+                    Lbl_angle_4(i).Text = "0"
+                    Lbl_angle_3(i).Text = "0"
                 Next i
-                lbl_L_4(1).Text = CStr(0)
-                Lbl_L3(1).Text = CStr(0)
+                lbl_L_4(1).Text = "0"
+                Lbl_L3(1).Text = "0"
         End Select
     End Sub
     Private Sub SubreflectNum()
@@ -270,7 +268,7 @@ Partial Friend Class FrmMain
         Dim i As Short
         Dim strLens_Dim As String
 
-        strLens_Dim = VB6.GetItemString((LstLens), LstLens.SelectedIndex)
+        strLens_Dim = VB6.GetItemString(LstLens, LstLens.SelectedIndex)
 
         For i = 0 To UBound(ST_lensData)
             ' Only the first lens whose code matches is used. Its focal range and CCD replace any

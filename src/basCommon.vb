@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On 
 
-Imports Microsoft.VisualBasic.Compatibility
-Imports System
 ''' <summary>
 ''' Module members are shared across the whole program, so each table exists once for all callers.
 ''' </summary>
@@ -217,14 +215,13 @@ Module basCommon
     ''' any other value lets the key through. The text box is only read.
     ''' </summary>
     Public Sub SubWriteNumCheck(ByRef KeyAscii As Short, ByRef intUpRimit As Short, ByRef Txtobje As System.Windows.Forms.TextBox)
-        Dim shtMatchFind, shtStringLen, shtMatchFindBak, shtKeyAscii As Short
+        Dim shtMatchFind, shtStringLen, shtKeyAscii As Short
         Dim strKey As String
-        Dim strBuffer As String
         Dim strTxtobje As String
         '引数keyAscii、txtブルックス
         shtKeyAscii = KeyAscii
         '入力データをkeyascii(2byte)⇒char(1byte)
-        strKey = CChar(Chr(KeyAscii))
+        strKey = Chr(KeyAscii)
         '引数txtブルックスの長さを確認
         strTxtobje = Txtobje.Text
         ' This is the length before the key is applied.
@@ -252,7 +249,7 @@ Module basCommon
         If Txtobje.SelectionLength > 0 And Txtobje.SelectionLength <= shtStringLen Then
             ' The original key is read again because KeyAscii may already be 0 from the check
             ' above.
-            strKey = CChar(Chr(shtKeyAscii))
+            strKey = Chr(shtKeyAscii)
 
             If strKey >= "0" And strKey <= "9" Then
 
@@ -274,7 +271,7 @@ Module basCommon
 
     End Sub
     Public Sub SubCheckStrNum(ByRef Txtobje As System.Windows.Forms.TextBox, ByRef intUPRemit As Short)
-        Dim StrCheck, StrItem As String
+        Dim StrCheck As String
         Dim intCHLen As Short
 
         StrCheck = Txtobje.Text
@@ -283,11 +280,9 @@ Module basCommon
         ' A length equal to the limit already triggers trimming, so at most intUPRemit - 1
         ' characters remain. With a limit of 6, "123456" becomes "12345".
         If intCHLen >= intUPRemit Then
-            StrItem = Txtobje.Text
-
             ' A limit of 0 or less passes the test for any text and gives Mid a negative length,
             ' which raises ArgumentException. A limit of 1 empties the box.
-            Txtobje.Text = Mid(StrItem, 1, intUPRemit - 1)
+            Txtobje.Text = Mid(StrCheck, 1, intUPRemit - 1)
 
         End If
 
