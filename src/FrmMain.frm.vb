@@ -8,7 +8,7 @@ Partial Friend Class FrmMain
         ' Unchecking disables and empties the selection, then recomputes the results without a
         ' chosen sensor size.
         If ChkCameraSelect.CheckState = System.Windows.Forms.CheckState.Checked Then
-            SubObjyectActivate()
+            SubObjectActivate()
         Else
             SubLensSelectInit()
 
@@ -31,7 +31,7 @@ Partial Friend Class FrmMain
         SubInitLensData()
     End Sub
 
-    Private Sub SubObjyectActivate()
+    Private Sub SubObjectActivate()
         Dim i As Short
 
         FraCameraType.Enabled = True

@@ -214,7 +214,7 @@ Module basCommon
     ''' The caller gets KeyAscii changed in place: 0 drops the key, 8 turns it into a backspace, and
     ''' any other value lets the key through. The text box is only read.
     ''' </summary>
-    Public Sub SubWriteNumCheck(ByRef KeyAscii As Short, ByRef intUpRimit As Short, ByRef Txtobje As System.Windows.Forms.TextBox)
+    Public Sub SubWriteNumCheck(ByRef KeyAscii As Short, ByRef intUpLimit As Short, ByRef Txtobje As System.Windows.Forms.TextBox)
         Dim shtMatchFind, shtStringLen, shtKeyAscii As Short
         Dim strKey As String
         Dim strTxtobje As String
@@ -262,27 +262,27 @@ Module basCommon
                 KeyAscii = 8
             End If
         Else
-            ' With no selection, input stops once the text holds intUpRimit characters. With a
+            ' With no selection, input stops once the text holds intUpLimit characters. With a
             ' limit of 5, a key is accepted at 4 characters and refused at 5.
-            If shtStringLen > (intUpRimit - 1) Then
+            If shtStringLen > (intUpLimit - 1) Then
                 KeyAscii = 0
             End If
         End If
 
     End Sub
-    Public Sub SubCheckStrNum(ByRef Txtobje As System.Windows.Forms.TextBox, ByRef intUPRemit As Short)
+    Public Sub SubCheckStrNum(ByRef Txtobje As System.Windows.Forms.TextBox, ByRef intUpLimit As Short)
         Dim StrCheck As String
         Dim intCHLen As Short
 
         StrCheck = Txtobje.Text
         intCHLen = Len(StrCheck)
 
-        ' A length equal to the limit already triggers trimming, so at most intUPRemit - 1
+        ' A length equal to the limit already triggers trimming, so at most intUpLimit - 1
         ' characters remain. With a limit of 6, "123456" becomes "12345".
-        If intCHLen >= intUPRemit Then
+        If intCHLen >= intUpLimit Then
             ' A limit of 0 or less passes the test for any text and gives Mid a negative length,
             ' which raises ArgumentException. A limit of 1 empties the box.
-            Txtobje.Text = Mid(StrCheck, 1, intUPRemit - 1)
+            Txtobje.Text = Mid(StrCheck, 1, intUpLimit - 1)
 
         End If
 
