@@ -38,8 +38,6 @@ Partial Friend Class FrmMain
 			Next i
 		Else
 			If Txt_ang_f.Text <> "" And Txt_ang_L.Text <> "" Then
-				P_f = CDbl(Txt_ang_f.Text)
-				P_L = CDbl(Txt_ang_L.Text)
 				For i = 4 To 2 Step -1
 					Select Case i
 						Case 2

@@ -411,7 +411,6 @@ ERR_ROUTIN:
         End If
         If dblW > 0 Then
             If TxtWandL_L.Text <> "" Then
-                dblL = CDbl(TxtWandL_L.Text)
                 ' Focal length = sensor width / scene width * distance, for each sensor size.
                 ' For example, W = 4.8 and L = 10 give f_3 = 4.8 / 4.8 * 10 = 10.0 and f_4 = 3.6 /
                 ' 4.8 * 10 = 7.5.
@@ -421,7 +420,6 @@ ERR_ROUTIN:
             End If
         ElseIf dblH > 0 Then
             If TxtWandL_L.Text <> "" Then
-                dblL = CDbl(TxtWandL_L.Text)
                 dblF_4 = ToHalfAdjust(CCD4_B / dblH * dblL, 1)
                 dblF_3 = ToHalfAdjust(CCD3_B / dblH * dblL, 1)
                 dblF_2 = ToHalfAdjust(CCD2_B / dblH * dblL, 1)
